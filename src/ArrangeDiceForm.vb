@@ -51,8 +51,7 @@ Public Class ArrangeDiceForm
 
         Dim box As PictureBox = DirectCast(sender, PictureBox)
         If e.Data.GetDataPresent(DataFormats.Bitmap) Then
-            ' source is set only in MouseDown, and PictureBox1 is not in that handler's list, so
-            ' PictureBox1 takes part in a swap only as the drop target.
+            ' source is set in MouseDown, where the drag started.
             source.Image = box.Image
             box.Image = DirectCast(e.Data.GetData(DataFormats.Bitmap), Bitmap)
         End If
@@ -76,20 +75,21 @@ Public Class ArrangeDiceForm
     ''' later drawn into the cursor, is an object apart from the source box's Image. DoDragDrop does
     ''' not return until the drop or cancel.
     ''' </summary>
-    Private Sub PictureBox2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox9.MouseDown, PictureBox8.MouseDown, PictureBox7.MouseDown, PictureBox6.MouseDown, PictureBox5.MouseDown, PictureBox4.MouseDown, PictureBox3.MouseDown, PictureBox2.MouseDown
+    Private Sub PictureBox2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox9.MouseDown, PictureBox8.MouseDown, PictureBox7.MouseDown, PictureBox6.MouseDown, PictureBox5.MouseDown, PictureBox4.MouseDown, PictureBox3.MouseDown, PictureBox2.MouseDown, PictureBox1.MouseDown
 
 
         source = DirectCast(sender, PictureBox)
         dragImage = DirectCast(source.Image.Clone, Bitmap)
-        source.DoDragDrop(dragImage, DragDropEffects.Move)
+        ' Named as DataFormats.Bitmap, which DragOver and DragDrop ask for; Mono offers a bare Bitmap under its type name only.
+        source.DoDragDrop(New DataObject(DataFormats.Bitmap, dragImage), DragDropEffects.Move)
     End Sub
 
     ''' <summary>
-    ''' Runs repeatedly while a drag started in PictureBox2 to PictureBox9 is in progress, so a new
+    ''' Runs repeatedly while a drag started in PictureBox1 to PictureBox9 is in progress, so a new
     ''' cursor is built on every feedback event. It reads dragImage, which MouseDown sets before
     ''' DoDragDrop begins.
     ''' </summary>
-    Public Sub PictureBoxes_giveFeedback(ByVal sender As Object, ByVal e As System.Windows.Forms.GiveFeedbackEventArgs) Handles PictureBox9.GiveFeedback, PictureBox8.GiveFeedback, PictureBox7.GiveFeedback, PictureBox6.GiveFeedback, PictureBox5.GiveFeedback, PictureBox4.GiveFeedback, PictureBox3.GiveFeedback, PictureBox2.GiveFeedback
+    Public Sub PictureBoxes_giveFeedback(ByVal sender As Object, ByVal e As System.Windows.Forms.GiveFeedbackEventArgs) Handles PictureBox9.GiveFeedback, PictureBox8.GiveFeedback, PictureBox7.GiveFeedback, PictureBox6.GiveFeedback, PictureBox5.GiveFeedback, PictureBox4.GiveFeedback, PictureBox3.GiveFeedback, PictureBox2.GiveFeedback, PictureBox1.GiveFeedback
         ' Without this the system drag cursor replaces Cursor.Current on every feedback event.
         e.UseDefaultCursors = False
         Dim moveCursor As Cursor
