@@ -40,6 +40,7 @@ Public Class ArrangeDiceForm
         PictureBox7.AllowDrop = True
         PictureBox8.AllowDrop = True
         PictureBox9.AllowDrop = True
+        PlaceYourBet.bet()
     End Sub
 
     ''' <summary>
@@ -183,6 +184,7 @@ Public Class ArrangeDiceForm
             Die1.BackgroundImage = Nothing
             Die2.BackgroundImage = Nothing
             turn = -1
+            PlaceYourBet.bet()
         End If
     End Sub
 
