@@ -81,7 +81,8 @@ Public Class ArrangeDiceForm
 
         source = DirectCast(sender, PictureBox)
         dragImage = DirectCast(source.Image.Clone, Bitmap)
-        ' Named as DataFormats.Bitmap, which DragOver and DragDrop ask for; Mono offers a bare Bitmap under its type name only.
+        ' Offered as DataFormats.Bitmap, which DragOver and DragDrop ask for; Mono would offer a bare
+        ' Bitmap under its type name only.
         source.DoDragDrop(New DataObject(DataFormats.Bitmap, dragImage), DragDropEffects.Move)
     End Sub
 

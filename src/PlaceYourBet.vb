@@ -61,7 +61,7 @@ Public Class PlaceYourBet
     End Sub
 
     Private Sub ClearBet_Click(sender As Object, e As EventArgs) Handles ClearBet.Click
-        ' CInt keeps + a sum; two strings would be joined.
+        ' CInt makes += add the bet; with two strings it would join their text.
         goldamount.Text += CInt(betamount.Text)
         betamount.Text = 0
     End Sub
