@@ -13,6 +13,7 @@ Public Class ArrangeDiceForm
     Dim diceRandom As New Random
     Dim source As PictureBox
     Dim dragImage As Bitmap
+    Dim dragCursor As Cursor
 
     ''' <summary>
     ''' Field order and types mirror the Win32 ICONINFO structure, because the value is copied field
@@ -84,6 +85,12 @@ Public Class ArrangeDiceForm
         ' Offered as DataFormats.Bitmap, which DragOver and DragDrop ask for; Mono would offer a bare
         ' Bitmap under its type name only.
         source.DoDragDrop(New DataObject(DataFormats.Bitmap, dragImage), DragDropEffects.Move)
+        ' The drag is over: the last cursor GiveFeedback built is no longer shown, so it is destroyed.
+        If dragCursor IsNot Nothing Then
+            Cursor.Current = Cursors.Default
+            DestroyIcon(dragCursor.Handle)
+            dragCursor = Nothing
+        End If
     End Sub
 
     ''' <summary>
@@ -111,8 +118,16 @@ Public Class ArrangeDiceForm
         ' together.
         moveCursor.Draw(graphic, New Rectangle(50, 50, moveCursor.Size.Width, moveCursor.Size.Height))
         graphic.DrawImage(dragImage, 15, 26, dragImage.Width, dragImage.Height)
+        graphic.Dispose()
+        moveCursor.Dispose()
         bmp.MakeTransparent(Color.Magenta)
-        Cursor.Current = CreateCursor(bmp)
+        ' A cursor made from a handle does not own it: the one built for the last event is
+        ' destroyed once the new one is showing.
+        Dim lastCursor As Cursor = dragCursor
+        dragCursor = CreateCursor(bmp)
+        Cursor.Current = dragCursor
+        bmp.Dispose()
+        If lastCursor IsNot Nothing Then DestroyIcon(lastCursor.Handle)
 
     End Sub
 
@@ -136,7 +151,7 @@ Public Class ArrangeDiceForm
         Dim pIcInfo As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(icInfo))
         Marshal.StructureToPtr(icInfo, pIcInfo, True)
         Dim cPtr As IntPtr = CreateIconIndirect(pIcInfo)
-        DestroyIcon(pIcInfo)
+        Marshal.FreeHGlobal(pIcInfo)
 
         ' CreateIconIndirect keeps its own copies of the bitmaps, so the handles from GetHbitmap
         ' can be deleted once the cursor exists. Each call to this function creates two of them.
