@@ -28,7 +28,7 @@ Public Class ArrangeDiceForm
         Public hbmColor As IntPtr
     End Structure
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ArrangeDiceForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Drop targets must opt in; without AllowDrop, the DragOver and DragDrop handlers below
         ' are not raised for that box.
@@ -77,7 +77,7 @@ Public Class ArrangeDiceForm
     ''' later drawn into the cursor, is an object apart from the source box's Image. DoDragDrop does
     ''' not return until the drop or cancel.
     ''' </summary>
-    Private Sub PictureBox2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox9.MouseDown, PictureBox8.MouseDown, PictureBox7.MouseDown, PictureBox6.MouseDown, PictureBox5.MouseDown, PictureBox4.MouseDown, PictureBox3.MouseDown, PictureBox2.MouseDown, PictureBox1.MouseDown
+    Private Sub PictureBoxes_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox9.MouseDown, PictureBox8.MouseDown, PictureBox7.MouseDown, PictureBox6.MouseDown, PictureBox5.MouseDown, PictureBox4.MouseDown, PictureBox3.MouseDown, PictureBox2.MouseDown, PictureBox1.MouseDown
 
 
         source = DirectCast(sender, PictureBox)
