@@ -211,7 +211,7 @@ Public Class ArrangeDiceForm
         Dim roll2 As Integer = diceRandom.Next(1, 7)
         Dim sum As Integer = roll1 + roll2
         turn = turn + 1
-        If sum.ToString <= 1 Then
+        If sum <= 1 Then
             MessageBox.Show("Arrange Dice Has Found an Error""Please Notify The Designer")
         End If
         If turn > 5 Then
@@ -221,7 +221,7 @@ Public Class ArrangeDiceForm
         ' Sum pictures use the same Image2 to Image12 resources as the die faces, so sum 2 shows
         ' the same picture as a die showing two. Only turns 1 to 5 have a sum slot; on turn 0 none
         ' is drawn.
-        If sum.ToString = 2 Then
+        If sum = 2 Then
             sum = 2
             If turn = 1 Then
                 turn1sum.BackgroundImage = My.Resources.Image2
@@ -238,7 +238,7 @@ Public Class ArrangeDiceForm
             If turn = 5 Then
                 turn5sum.BackgroundImage = My.Resources.Image2
             End If
-        ElseIf sum.ToString = 3 Then
+        ElseIf sum = 3 Then
             sum = 3
             If turn = 1 Then
                 turn1sum.BackgroundImage = My.Resources.Image3
@@ -255,7 +255,7 @@ Public Class ArrangeDiceForm
             If turn = 5 Then
                 turn5sum.BackgroundImage = My.Resources.Image3
             End If
-        ElseIf sum.ToString = 4 Then
+        ElseIf sum = 4 Then
             sum = 4
             If turn = 1 Then
                 turn1sum.BackgroundImage = My.Resources.Image4
@@ -272,7 +272,7 @@ Public Class ArrangeDiceForm
             If turn = 5 Then
                 turn5sum.BackgroundImage = My.Resources.Image4
             End If
-        ElseIf sum.ToString = 5 Then
+        ElseIf sum = 5 Then
             sum = 5
             If turn = 1 Then
                 turn1sum.BackgroundImage = My.Resources.Image5
@@ -289,7 +289,7 @@ Public Class ArrangeDiceForm
             If turn = 5 Then
                 turn5sum.BackgroundImage = My.Resources.Image5
             End If
-        ElseIf sum.ToString = 6 Then
+        ElseIf sum = 6 Then
             sum = 6
             If turn = 1 Then
                 turn1sum.BackgroundImage = My.Resources.Image6
@@ -306,7 +306,7 @@ Public Class ArrangeDiceForm
             If turn = 5 Then
                 turn5sum.BackgroundImage = My.Resources.Image6
             End If
-        ElseIf sum.ToString = 7 Then
+        ElseIf sum = 7 Then
             sum = 7
             If turn = 1 Then
                 turn1sum.BackgroundImage = My.Resources.Image7
@@ -323,7 +323,7 @@ Public Class ArrangeDiceForm
             If turn = 5 Then
                 turn5sum.BackgroundImage = My.Resources.Image7
             End If
-        ElseIf sum.ToString = 8 Then
+        ElseIf sum = 8 Then
             sum = 8
             If turn = 1 Then
                 turn1sum.BackgroundImage = My.Resources.Image8
@@ -340,7 +340,7 @@ Public Class ArrangeDiceForm
             If turn = 5 Then
                 turn5sum.BackgroundImage = My.Resources.Image8
             End If
-        ElseIf sum.ToString = 9 Then
+        ElseIf sum = 9 Then
             sum = 9
             If turn = 1 Then
                 turn1sum.BackgroundImage = My.Resources.Image9
@@ -357,7 +357,7 @@ Public Class ArrangeDiceForm
             If turn = 5 Then
                 turn5sum.BackgroundImage = My.Resources.Image9
             End If
-        ElseIf sum.ToString = 10 Then
+        ElseIf sum = 10 Then
             sum = 10
             If turn = 1 Then
                 turn1sum.BackgroundImage = My.Resources.Image10
@@ -374,7 +374,7 @@ Public Class ArrangeDiceForm
             If turn = 5 Then
                 turn5sum.BackgroundImage = My.Resources.Image10
             End If
-        ElseIf sum.ToString = 11 Then
+        ElseIf sum = 11 Then
             sum = 11
             If turn = 1 Then
                 turn1sum.BackgroundImage = My.Resources.Image11
@@ -391,7 +391,7 @@ Public Class ArrangeDiceForm
             If turn = 5 Then
                 turn5sum.BackgroundImage = My.Resources.Image11
             End If
-        ElseIf sum.ToString = 12 Then
+        ElseIf sum = 12 Then
             sum = 12
             If turn = 1 Then
                 turn1sum.BackgroundImage = My.Resources.Image12
